@@ -40,7 +40,7 @@ Public Class FrmLauncher
         FrmSplash.SetThirdColor(ThirdColor)
         ' Command() returns the program's start-up arguments as one string, without the program
         ' path.
-        FrmSplash.cmdargument(Microsoft.VisualBasic.Command())
+        FrmSplash.SetCommandArgument(Microsoft.VisualBasic.Command())
 
         FrmSplash.SetLicenseURL(LicenseURL)
 

@@ -73,7 +73,7 @@ Public Class FrmSplash
         ThirdColor = Value
     End Sub
 
-    Public Sub cmdargument(Value As String)
+    Public Sub SetCommandArgument(Value As String)
         CommandArgument = Value
     End Sub
 
